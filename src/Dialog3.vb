@@ -1,0 +1,3 @@
+Public Class Dialog3
+
+End Class
