@@ -50,4 +50,14 @@ Public Class JobTests
         Assert.True(icon)
     End Sub
 
+    <Fact>
+    Public Sub ExitClosesForm1()
+        OnUiThread(Sub()
+                       Dim form As Form1 = MyProject.Forms.Form1
+                       form.Show()
+                       form.close.PerformClick()
+                       Assert.True(form.IsDisposed)
+                   End Sub)
+    End Sub
+
 End Class
