@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 Imports System.Windows.Forms
@@ -8,6 +9,10 @@ Imports Xunit
 ' Each job is driven through Form1's menus on a thread of its own, so that every test gets its
 ' own default instances of Form1 and the dialogs, as the program makes them.
 Public Class JobTests
+
+    Const Plain As String = "the quick brown fox jumps over the lazy dog ABC123"
+    Const Encoded As String = "╠░☻Φ╩½╢╚¼Φ╪╛→∟═Φσ→ΓΦ╫½$⌐ⁿΦ→╔☻╛Φ╠░☻Φ▒§█╞Φ╬→┼ΦABC123"
+    Const Desktop As String = "C:\Documents and Settings\All Users\Desktop\"
 
     Public Sub New()
         Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
@@ -28,6 +33,25 @@ Public Class JobTests
         t.Start()
         t.Join()
         If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ' Shows Form1 with the given text in its editor, runs the test's clicks, then closes it.
+    Private Shared Sub WithForm1(ByVal text As String, ByVal clicks As Action(Of Form1))
+        OnUiThread(Sub()
+                       Dim form As Form1 = MyProject.Forms.Form1
+                       form.Show()
+                       form.rtb.Text = text
+                       clicks(form)
+                       DirectCast(form, Form).Close()
+                   End Sub)
+    End Sub
+
+    ' Answers a file name dialog as a person would, once it is shown.
+    Private Shared Sub AnswerName(ByVal dialog As Form, ByVal box As TextBox, ByVal name As String, ByVal button As Button)
+        AddHandler dialog.Shown, Sub()
+                                     box.Text = name
+                                     button.PerformClick()
+                                 End Sub
     End Sub
 
     <Fact>
@@ -58,6 +82,117 @@ Public Class JobTests
                        form.close.PerformClick()
                        Assert.True(form.IsDisposed)
                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheEncodedTextOnOkAndNothingOnCancel()
+        WithForm1(Plain, Sub(form)
+                             AnswerName(MyProject.Forms.Dialog2, MyProject.Forms.Dialog2.TextBox1, "note", MyProject.Forms.Dialog2.OK_Button)
+                             form.save.PerformClick()
+                             Assert.Equal(Encoded, File.ReadAllText(Desktop & "note.cce"))
+                             Assert.Equal(Plain, form.rtb.Text)
+                         End Sub)
+        WithForm1(Plain, Sub(form)
+                             AnswerName(MyProject.Forms.Dialog2, MyProject.Forms.Dialog2.TextBox1, "dropped", MyProject.Forms.Dialog2.Cancel_Button)
+                             form.save.PerformClick()
+                             Assert.False(File.Exists(Desktop & "dropped.cce"))
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OpenDecodesTheSavedFileAndReportsAMissingOne()
+        WithForm1(Plain, Sub(form)
+                             AnswerName(MyProject.Forms.Dialog2, MyProject.Forms.Dialog2.TextBox1, "note", MyProject.Forms.Dialog2.OK_Button)
+                             form.save.PerformClick()
+                             form.rtb.Text = ""
+                             AnswerName(MyProject.Forms.Dialog3, MyProject.Forms.Dialog3.TextBox1, "note", MyProject.Forms.Dialog3.OK_Button)
+                             form.open.PerformClick()
+                             Assert.Equal(Plain, form.rtb.Text)
+                         End Sub)
+        WithForm1(Encoded, Sub(form)
+                             Dim message As String = Nothing
+                             Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+                             AddHandler timer.Tick, Sub()
+                                                        For Each box As Form In Application.OpenForms
+                                                            ' Mono's message box keeps the text it shows in a private field.
+                                                            Dim text As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                                            If text IsNot Nothing Then
+                                                                timer.Stop()
+                                                                message = CStr(text.GetValue(box))
+                                                                box.Close()
+                                                                Exit For
+                                                            End If
+                                                        Next
+                                                    End Sub
+                             timer.Start()
+                             AnswerName(MyProject.Forms.Dialog3, MyProject.Forms.Dialog3.TextBox1, "missing", MyProject.Forms.Dialog3.OK_Button)
+                             form.open.PerformClick()
+                             Assert.Equal("File: NOT FOUND!", message)
+                             Assert.Equal(Encoded, form.rtb.Text)
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InfoShowsDialog1()
+        WithForm1("", Sub(form)
+                          Dim shown As Boolean
+                          AddHandler MyProject.Forms.Dialog1.Shown, Sub()
+                                                                      shown = True
+                                                                      MyProject.Forms.Dialog1.OK_Button.PerformClick()
+                                                                  End Sub
+                          form.InfoToolStripMenuItem.PerformClick()
+                          Assert.True(shown)
+                      End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditMenuActsOnTheEditorText()
+        WithForm1("abc", Sub(form)
+                             form.SelectAllToolStripMenuItem.PerformClick()
+                             form.CopeToolStripMenuItem.PerformClick()
+                             form.rtb.Select(3, 0)
+                             form.PasteToolStripMenuItem.PerformClick()
+                             ' Mono's RichTextBox ends pasted text with a line feed.
+                             Dim pasted As String = form.rtb.Text
+                             Assert.Equal("abcabc", pasted.TrimEnd())
+                             form.SelectAllToolStripMenuItem.PerformClick()
+                             form.CutToolStripMenuItem.PerformClick()
+                             Assert.Equal("", form.rtb.Text)
+                             form.UndoToolStripMenuItem.PerformClick()
+                             Assert.Equal(pasted, form.rtb.Text)
+                             form.RedoToolStripMenuItem.PerformClick()
+                             Assert.Equal("", form.rtb.Text)
+                             form.PasteToolStripMenuItem.PerformClick()
+                             Assert.Equal("abcabc", form.rtb.Text.TrimEnd())
+                         End Sub)
+    End Sub
+
+    ' Clicks Code > Encode or Decode and reads what Dialog4 shows, then closes it with OK.
+    Private Shared Function ResultOf(ByVal item As ToolStripMenuItem) As String
+        Dim result As String = Nothing
+        Dim dialog As Dialog4 = MyProject.Forms.Dialog4
+        AddHandler dialog.Shown, Sub()
+                                     result = dialog.RichTextBox1.Text
+                                     dialog.OK_Button.PerformClick()
+                                 End Sub
+        item.PerformClick()
+        Return result
+    End Function
+
+    <Fact>
+    Public Sub EncodeShowsTheEncodedText()
+        WithForm1(Plain, Sub(form)
+                             Assert.Equal(Encoded, ResultOf(form.EncodeToolStripMenuItem))
+                             Assert.Equal(Plain, form.rtb.Text)
+                         End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DecodeShowsThePlainText()
+        WithForm1(Encoded, Sub(form)
+                               Assert.Equal(Plain, ResultOf(form.DecodeToolStripMenuItem))
+                               Assert.Equal(Encoded, form.rtb.Text)
+                           End Sub)
     End Sub
 
 End Class
