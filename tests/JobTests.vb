@@ -47,11 +47,11 @@ Public Class JobTests
     End Sub
 
     ' Answers a file name dialog as a person would, once it is shown.
-    Private Shared Sub AnswerName(ByVal dialog As Form, ByVal box As TextBox, ByVal name As String, ByVal button As Button)
-        AddHandler dialog.Shown, Sub()
-                                     box.Text = name
-                                     button.PerformClick()
-                                 End Sub
+    Private Shared Sub AnswerName(ByVal box As TextBox, ByVal name As String, ByVal button As Button)
+        AddHandler button.FindForm().Shown, Sub()
+                                                box.Text = name
+                                                button.PerformClick()
+                                            End Sub
     End Sub
 
     <Fact>
@@ -87,13 +87,13 @@ Public Class JobTests
     <Fact>
     Public Sub SaveWritesTheEncodedTextOnOkAndNothingOnCancel()
         WithForm1(Plain, Sub(form)
-                             AnswerName(MyProject.Forms.Dialog2, MyProject.Forms.Dialog2.TextBox1, "note", MyProject.Forms.Dialog2.OK_Button)
+                             AnswerName(MyProject.Forms.Dialog2.TextBox1, "note", MyProject.Forms.Dialog2.OK_Button)
                              form.save.PerformClick()
                              Assert.Equal(Encoded, File.ReadAllText(Desktop & "note.cce"))
                              Assert.Equal(Plain, form.rtb.Text)
                          End Sub)
         WithForm1(Plain, Sub(form)
-                             AnswerName(MyProject.Forms.Dialog2, MyProject.Forms.Dialog2.TextBox1, "dropped", MyProject.Forms.Dialog2.Cancel_Button)
+                             AnswerName(MyProject.Forms.Dialog2.TextBox1, "dropped", MyProject.Forms.Dialog2.Cancel_Button)
                              form.save.PerformClick()
                              Assert.False(File.Exists(Desktop & "dropped.cce"))
                          End Sub)
@@ -102,10 +102,10 @@ Public Class JobTests
     <Fact>
     Public Sub OpenDecodesTheSavedFileAndReportsAMissingOne()
         WithForm1(Plain, Sub(form)
-                             AnswerName(MyProject.Forms.Dialog2, MyProject.Forms.Dialog2.TextBox1, "note", MyProject.Forms.Dialog2.OK_Button)
+                             AnswerName(MyProject.Forms.Dialog2.TextBox1, "note", MyProject.Forms.Dialog2.OK_Button)
                              form.save.PerformClick()
                              form.rtb.Text = ""
-                             AnswerName(MyProject.Forms.Dialog3, MyProject.Forms.Dialog3.TextBox1, "note", MyProject.Forms.Dialog3.OK_Button)
+                             AnswerName(MyProject.Forms.Dialog3.TextBox1, "note", MyProject.Forms.Dialog3.OK_Button)
                              form.open.PerformClick()
                              Assert.Equal(Plain, form.rtb.Text)
                          End Sub)
@@ -125,7 +125,7 @@ Public Class JobTests
                                                         Next
                                                     End Sub
                              timer.Start()
-                             AnswerName(MyProject.Forms.Dialog3, MyProject.Forms.Dialog3.TextBox1, "missing", MyProject.Forms.Dialog3.OK_Button)
+                             AnswerName(MyProject.Forms.Dialog3.TextBox1, "missing", MyProject.Forms.Dialog3.OK_Button)
                              form.open.PerformClick()
                              Assert.Equal("File: NOT FOUND!", message)
                              Assert.Equal(Encoded, form.rtb.Text)
