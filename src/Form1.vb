@@ -5,8 +5,9 @@ Public Class Form1
 
         Dim str As String = ""
         Dialog3.ShowDialog()
-        ' The name comes from Dialog3's text box whatever button closed it. The desktop folder and
-        ' the .cce extension are always added here.
+        ' Cancel leaves the editor as it is. On OK the name comes from Dialog3's text box; the
+        ' desktop folder and the .cce extension are always added here.
+        If Dialog3.DialogResult <> Windows.Forms.DialogResult.OK Then Exit Sub
         Dim Datei As String = "C:\Documents and Settings\All Users\Desktop\" & Dialog3.TextBox1.Text & ".cce"
         Dim Vorhanden As Boolean = My.Computer.FileSystem.FileExists(Datei)
         If Vorhanden = True Then

@@ -84,6 +84,28 @@ Public Class JobTests
                    End Sub)
     End Sub
 
+    ' Clicks the item and returns the text of the message box that it shows, closing the box.
+    Private Shared Function MessageOf(ByVal item As ToolStripMenuItem) As String
+        Dim message As String = Nothing
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each box As Form In Application.OpenForms
+                                       ' Mono's message box keeps the text it shows in a private field.
+                                       Dim text As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       If text IsNot Nothing Then
+                                           timer.Stop()
+                                           message = CStr(text.GetValue(box))
+                                           box.Close()
+                                           Exit For
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        item.PerformClick()
+        timer.Dispose()
+        Return message
+    End Function
+
     <Fact>
     Public Sub SaveWritesTheEncodedTextOnOkAndNothingOnCancel()
         WithForm1(Plain, Sub(form)
@@ -100,7 +122,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub OpenDecodesTheSavedFileAndReportsAMissingOne()
+    Public Sub OpenDecodesTheSavedFileOnOkOnlyAndReportsAMissingOne()
         WithForm1(Plain, Sub(form)
                              AnswerName(MyProject.Forms.Dialog2.TextBox1, "note", MyProject.Forms.Dialog2.OK_Button)
                              form.save.PerformClick()
@@ -110,26 +132,15 @@ Public Class JobTests
                              Assert.Equal(Plain, form.rtb.Text)
                          End Sub)
         WithForm1(Encoded, Sub(form)
-                             Dim message As String = Nothing
-                             Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-                             AddHandler timer.Tick, Sub()
-                                                        For Each box As Form In Application.OpenForms
-                                                            ' Mono's message box keeps the text it shows in a private field.
-                                                            Dim text As FieldInfo = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                                            If text IsNot Nothing Then
-                                                                timer.Stop()
-                                                                message = CStr(text.GetValue(box))
-                                                                box.Close()
-                                                                Exit For
-                                                            End If
-                                                        Next
-                                                    End Sub
-                             timer.Start()
-                             AnswerName(MyProject.Forms.Dialog3.TextBox1, "missing", MyProject.Forms.Dialog3.OK_Button)
-                             form.open.PerformClick()
-                             Assert.Equal("File: NOT FOUND!", message)
-                             Assert.Equal(Encoded, form.rtb.Text)
-                         End Sub)
+                               AnswerName(MyProject.Forms.Dialog3.TextBox1, "missing", MyProject.Forms.Dialog3.OK_Button)
+                               Assert.Equal("File: NOT FOUND!", MessageOf(form.open))
+                               Assert.Equal(Encoded, form.rtb.Text)
+                           End Sub)
+        WithForm1("", Sub(form)
+                          AnswerName(MyProject.Forms.Dialog3.TextBox1, "note", MyProject.Forms.Dialog3.Cancel_Button)
+                          form.open.PerformClick()
+                          Assert.Equal("", form.rtb.Text)
+                      End Sub)
     End Sub
 
     <Fact>
