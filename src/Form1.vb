@@ -96,7 +96,13 @@ Public Class Form1
         If Dialog2.DialogResult = Windows.Forms.DialogResult.OK Then
             ' Passing False overwrites any existing file of the same name instead of appending to
             ' it.
-            My.Computer.FileSystem.WriteAllText("C:\Documents and Settings\All Users\Desktop\" & Dialog2.TextBox1.Text & ".cce", str, False)
+            ' A name that the file system refuses, or a folder that is missing or read-only, is
+            ' reported and the editor keeps its text.
+            Try
+                My.Computer.FileSystem.WriteAllText("C:\Documents and Settings\All Users\Desktop\" & Dialog2.TextBox1.Text & ".cce", str, False)
+            Catch
+                MsgBox("File: NOT SAVED!", MsgBoxStyle.Critical)
+            End Try
         Else
             Exit Sub
         End If

@@ -107,7 +107,7 @@ Public Class JobTests
     End Function
 
     <Fact>
-    Public Sub SaveWritesTheEncodedTextOnOkAndNothingOnCancel()
+    Public Sub SaveWritesTheEncodedTextOnOkNothingOnCancelAndReportsAFailure()
         WithForm1(Plain, Sub(form)
                              AnswerName(MyProject.Forms.Dialog2.TextBox1, "note", MyProject.Forms.Dialog2.OK_Button)
                              form.save.PerformClick()
@@ -118,6 +118,11 @@ Public Class JobTests
                              AnswerName(MyProject.Forms.Dialog2.TextBox1, "dropped", MyProject.Forms.Dialog2.Cancel_Button)
                              form.save.PerformClick()
                              Assert.False(File.Exists(Desktop & "dropped.cce"))
+                         End Sub)
+        WithForm1(Plain, Sub(form)
+                             AnswerName(MyProject.Forms.Dialog2.TextBox1, "no/such/folder", MyProject.Forms.Dialog2.OK_Button)
+                             Assert.Equal("File: NOT SAVED!", MessageOf(form.save))
+                             Assert.Equal(Plain, form.rtb.Text)
                          End Sub)
     End Sub
 
