@@ -129,7 +129,7 @@ Public Class Form1
         rtb.Cut()
     End Sub
 
-    Private Sub CopeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopeToolStripMenuItem.Click
+    Private Sub CopyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyToolStripMenuItem.Click
         rtb.Copy()
     End Sub
 

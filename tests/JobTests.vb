@@ -62,7 +62,7 @@ Public Class JobTests
                        AddHandler form.Shown, Sub()
                                                   title = form.Text
                                                   menus = String.Join(",", From item As ToolStripItem In form.MenuStrip1.Items Select item.Text)
-                                                  images = {form.open, form.save, form.InfoToolStripMenuItem, form.UndoToolStripMenuItem, form.RedoToolStripMenuItem, form.CutToolStripMenuItem, form.CopeToolStripMenuItem, form.PasteToolStripMenuItem}.All(Function(item) item.Image IsNot Nothing)
+                                                  images = {form.open, form.save, form.InfoToolStripMenuItem, form.UndoToolStripMenuItem, form.RedoToolStripMenuItem, form.CutToolStripMenuItem, form.CopyToolStripMenuItem, form.PasteToolStripMenuItem}.All(Function(item) item.Image IsNot Nothing)
                                                   icon = form.Icon IsNot Nothing
                                                   DirectCast(form, Form).Close()
                                               End Sub
@@ -165,7 +165,7 @@ Public Class JobTests
     Public Sub EditMenuActsOnTheEditorText()
         WithForm1("abc", Sub(form)
                              form.SelectAllToolStripMenuItem.PerformClick()
-                             form.CopeToolStripMenuItem.PerformClick()
+                             form.CopyToolStripMenuItem.PerformClick()
                              form.rtb.Select(3, 0)
                              form.PasteToolStripMenuItem.PerformClick()
                              ' Mono's RichTextBox ends pasted text with a line feed.
