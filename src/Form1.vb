@@ -141,7 +141,7 @@ Public Class Form1
         rtb.SelectAll()
     End Sub
 
-    Private Sub InfoToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
+    Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
         Dialog1.ShowDialog()
     End Sub
 
